@@ -25,14 +25,14 @@ Partial Public Class Form1
 
         End Try
 
-        ' Compare mode 1 is a case-insensitive text compare. The result is True only if the mailto
+        ' CompareMethod.Text is a case-insensitive compare. The result is True only if the mailto
         ' handler command contains "Outlook" but not "Express". If the key is missing, the
         ' exception is swallowed and RegmailString keeps its earlier value; when that is Nothing,
         ' InStr gives 0 and the function returns False.
-        MSW = InStr(RegmailString, "Express", 1)
+        MSW = InStr(RegmailString, "Express", CompareMethod.Text)
         If MSW = 0 Then
             'Kein Outlook Express
-            MSW = InStr(RegmailString, "Outlook", 1)
+            MSW = InStr(RegmailString, "Outlook", CompareMethod.Text)
             ' Any nonzero position counts as found.
             If MSW Then
                 Return True 'Outlook gefunden

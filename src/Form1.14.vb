@@ -7,7 +7,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Füllt CB_Com mit den seriellen Ports des Rechners; ein noch vorhandener gewählter Port
-    ''' bleibt gewählt.
+    ''' bleibt gewählt, sonst wird der erste gefundene gewählt.
     ''' </summary>
     Sub Com_SucheCOMs(ByVal Aufklappen As Boolean, ByVal Melden As Boolean)
         Dim Auswahl As String = CB_Com.Text
@@ -16,6 +16,7 @@ Partial Public Class Form1
             CB_Com.Items.Add(COM)
         Next
         CB_Com.Text = Auswahl
+        If CB_Com.SelectedIndex < 0 And CB_Com.Items.Count > 0 Then CB_Com.SelectedIndex = 0
         If Melden Then TB_Log.Text = "COM-Ports gefunden: " & CB_Com.Items.Count & vbCrLf & TB_Log.Text
         If Aufklappen Then CB_Com.DroppedDown = True
     End Sub
@@ -79,8 +80,9 @@ Partial Public Class Form1
         Geraet_gefunden = False
         S_RW_Fehler.Checked = False
         If SP.IsOpen Then SP.Close()
-        SP.PortName = CB_Com.Text
+        SP.PortName = CB_Com.SelectedItem
         For gz = 0 To V_GeraeteListe.Table.Rows.Count - 1
+            GL_1Zeile_lesen(gz)
             If G_Init() Then Exit For
         Next
         If Not SP.IsOpen Then

@@ -933,6 +933,7 @@ Partial Class Form1
         '
         'DGV_geraet
         '
+        Me.DGV_geraet.AllowUserToAddRows = False
         Me.DGV_geraet.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DGV_geraet.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCellsExceptHeaders
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -979,6 +980,7 @@ Partial Class Form1
         '
         'DGV_datei
         '
+        Me.DGV_datei.AllowUserToAddRows = False
         Me.DGV_datei.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DGV_datei.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCellsExceptHeaders
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

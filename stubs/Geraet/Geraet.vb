@@ -3,6 +3,7 @@
 ' set (ID -> Wert), and answers the protocol in src/Protokoll.vb on its standard input and output,
 ' which geraet.sh joins to the port. Aufruf: Geraet.exe <Datensatz.jsc> <InitResponse> [Speicherabbild]
 ' After every write it stores its memory, one "Adresse=Wert" line each, in the Speicherabbild file.
+' With PICCOM_SCHREIBSCHUTZ=1 it is a write-protected device: it refuses write enable with 00h.
 Imports System.IO
 
 Module Geraet
@@ -21,6 +22,7 @@ Module Geraet
         Dim Init As Byte = CByte(Argumente(1))
         Dim Abbild As String = If(Argumente.Length > 2, Argumente(2), Nothing)
         Dim Freigegeben As Boolean = False
+        Dim Schreibschutz As Boolean = Environment.GetEnvironmentVariable("PICCOM_SCHREIBSCHUTZ") = "1"
 
         Do
             Dim Befehl As Integer = Eingang.ReadByte()
@@ -40,8 +42,12 @@ Module Geraet
                     Antworten(Speicher(Adresse))
                 Case Befehl_Freigabe
                     Dim Schluessel As Byte = Lesen()
-                    If Schluessel = Freigabe_Schluessel Then Freigegeben = Not Freigegeben
-                    Antworten(Schluessel)
+                    If Schreibschutz Then
+                        Antworten(0)
+                    Else
+                        If Schluessel = Freigabe_Schluessel Then Freigegeben = Not Freigegeben
+                        Antworten(Schluessel)
+                    End If
                 Case Else
                     Antworten(CByte(Befehl))
             End Select

@@ -9,6 +9,8 @@ Imports System.Threading
 ''' </summary>
 Public NotInheritable Class Oberflaeche
     Private Shared ReadOnly Arbeit As New BlockingCollection(Of Action)
+    ' Geschlossene Meldungen bleiben unter Mono sichtbar in OpenForms stehen.
+    Private Shared ReadOnly Meldungen_erledigt As New HashSet(Of Form)
 
     Shared Sub New()
         Dim Faden As New Thread(Sub()
@@ -34,7 +36,7 @@ Public NotInheritable Class Oberflaeche
                            End Try
                            Fertig.Set()
                        End Sub)
-            If Not Fertig.Wait(180000) Then Throw New TimeoutException("Oberflächen-Schritt hängt")
+            If Not Fertig.Wait(60000) Then Throw New TimeoutException("Oberflächen-Schritt hängt; offen: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & " '" & f.Text & "' " & Meldung(f))))
         End Using
         If Fehler IsNot Nothing Then Fehler.Throw()
     End Sub
@@ -48,12 +50,13 @@ Public NotInheritable Class Oberflaeche
         Dim Texte As New List(Of String)
         Tun(Sub()
                 Dim Offen As New Queue(Of Action(Of Form))(Antworten)
-                Dim Erledigt As New HashSet(Of Form)
+                Dim Erledigt As New HashSet(Of Form)(Meldungen_erledigt)
                 Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 50}
                 AddHandler Uhr.Tick, Sub()
                                          For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                              If Not f.Modal OrElse Not f.Visible OrElse Erledigt.Contains(f) Then Continue For
                                              Erledigt.Add(f)
+                                             If Meldung(f) IsNot Nothing Then Meldungen_erledigt.Add(f)
                                              If Meldung(f) IsNot Nothing Then Texte.Add(Meldung(f))
                                              If Offen.Count > 0 Then
                                                  Offen.Dequeue()(f)
@@ -93,8 +96,39 @@ Public NotInheritable Class Oberflaeche
         Eintrag.PerformClick()
     End Sub
 
+    ''' <summary>Antwort für einen Datei-Dialog: den Pfad eintragen und Öffnen/Speichern drücken.</summary>
+    Public Shared Function Datei(ByVal Dialog As FileDialog, ByVal Pfad As String, Optional ByVal Vorschlag As List(Of String) = Nothing) As Action(Of Form)
+        Return Sub(f)
+                   Dim Alle = Steuerelemente(f).ToList()
+                   Dim Name = Alle.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*"))
+                   If Vorschlag IsNot Nothing Then Vorschlag.Add(Name.Text)
+                   Name.Text = Pfad
+                   Alle.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+               End Sub
+    End Function
+
+    Private Shared Iterator Function Steuerelemente(ByVal c As Control) As IEnumerable(Of Control)
+        For Each k As Control In c.Controls
+            Yield k
+            For Each e In Steuerelemente(k)
+                Yield e
+            Next
+        Next
+    End Function
+
+    ''' <summary>Pumpt die Nachrichten, bis die Bedingung gilt (höchstens 20 s).</summary>
+    Public Shared Sub Warten(ByVal Bedingung As Func(Of Boolean))
+        Tun(Sub()
+                Dim Ende = Date.Now.AddSeconds(20)
+                Do Until Bedingung() OrElse Date.Now > Ende
+                    Application.DoEvents()
+                    Thread.Sleep(20)
+                Loop
+            End Sub)
+    End Sub
+
     ''' <summary>Ein privates Feld des Programms lesen, z. B. den Zustand nach einem Schritt.</summary>
-    Public Shared Function Feld(ByVal Objekt As Object, ByVal Name As String) As Object
-        Return Objekt.GetType().GetField(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Objekt)
+    Public Shared Function Feld(ByVal Objekt As Object, ByVal Name As String, Optional ByVal Typ As Type = Nothing) As Object
+        Return If(Typ, Objekt.GetType()).GetField(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Objekt)
     End Function
 End Class

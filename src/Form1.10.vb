@@ -511,7 +511,7 @@ Partial Public Class Form1
         If Not ViewAusf.Item(32).Item("Wert") = NUD_I32.Value Then
             ViewAusf.Item(32).Item("Wert") = NUD_I32.Value
         End If
-        P_WerteRefresh(31, NUD_I32, TB_I32, L_I32)
+        P_WerteRefresh(32, NUD_I32, TB_I32, L_I32)
     End Sub
 
 

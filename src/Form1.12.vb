@@ -491,7 +491,7 @@ Partial Public Class Form1
         End Select
     End Function
 
-    Private Sub GerätedparameterZurückschreibenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_ParameterZurückschreiben.Click
+    Private Sub GerätedparameterZurückschreibenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_ParameterZurückschreiben.Click, B_Gschreiben.Click
         G_Schreiben()
         ' The single-line If puts both statements in the Then part. On a read/write error the
         ' device is disconnected and the flag is reset. Only a clean write accepts the changes, so

@@ -97,7 +97,7 @@ Public NotInheritable Class Oberflaeche
     End Sub
 
     ''' <summary>Antwort für einen Datei-Dialog: den Pfad eintragen und Öffnen/Speichern drücken.</summary>
-    Public Shared Function Datei(ByVal Dialog As FileDialog, ByVal Pfad As String, Optional ByVal Vorschlag As List(Of String) = Nothing) As Action(Of Form)
+    Public Shared Function Datei(ByVal Pfad As String, Optional ByVal Vorschlag As List(Of String) = Nothing) As Action(Of Form)
         Return Sub(f)
                    Dim Alle = Steuerelemente(f).ToList()
                    Dim Name = Alle.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*"))

@@ -26,7 +26,7 @@ Public Module Programm
 
     ''' <summary>Datei → Dateidatensatz laden, im Dialog den Pfad wählen; zurück kommen die Meldungen.</summary>
     Public Function Oeffnen(ByVal Pfad As String) As List(Of String)
-        Return Oberflaeche.MitDialogen(Sub() Oberflaeche.Klick(F.Menue_Datei_Oeffnen), Oberflaeche.Datei(F.OFD_OpenXMLFile, Pfad))
+        Return Oberflaeche.MitDialogen(Sub() Oberflaeche.Klick(F.Menue_Datei_Oeffnen), Oberflaeche.Datei(Pfad))
     End Function
 
     ''' <summary>Benutzerlevel über den Anmeldedialog wechseln.</summary>

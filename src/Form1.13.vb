@@ -82,11 +82,11 @@ Partial Public Class Form1
         Dim Anh As String
         Dim Param As Object
         Anh = Me.DateidatensatzSpeichernUnter(False)
-        ' This builds four space-separated arguments: Zallanexsupport unquoted, then MailDaten, a
+        ' This builds four space-separated arguments: Schneidersupport unquoted, then MailDaten, a
         ' fixed note text and the saved file path. Each of the last three is in double quotes so
         ' that spaces survive. If the program cannot be started, the error is swallowed and no
         ' message is shown.
-        Param = Zallanexsupport + " " + """" + MailDaten + """" + " " + """" + "Anmerkungen zum Datensatz:" + """" + " " + """" + Anh + """"
+        Param = Schneidersupport + " " + """" + MailDaten + """" + " " + """" + "Anmerkungen zum Datensatz:" + """" + " " + """" + Anh + """"
         Try
             Process.Start("MailSendAttachCmd.exe", Param)
         Catch ex As Exception
@@ -100,7 +100,7 @@ Partial Public Class Form1
         Anh = Me.GDatensatzSpeichernUnter(False)
         ' This uses the same argument layout as the file data set, but with MailGDaten and the
         ' device data set file.
-        Param = Zallanexsupport + " " + """" + MailGDaten + """" + " " + """" + "Anmerkungen zum Datensatz:" + """" + " " + """" + Anh + """"
+        Param = Schneidersupport + " " + """" + MailGDaten + """" + " " + """" + "Anmerkungen zum Datensatz:" + """" + " " + """" + Anh + """"
         Try
             Process.Start("MailSendAttachCmd.exe", Param)
         Catch ex As Exception

@@ -60,6 +60,26 @@ Public Class DateiTests
                             Assert.Equal("7", Zeile(19)("Wert"))
                             F.TB_comment.Text = "Geändert"
                             Assert.Equal("Geändert", Zeile(100)("Wert"))
+                            F.NUD_I32.Value = 7
+                            Assert.Equal("7", Zeile(32)("Wert"))
+                            Assert.Equal("7 ", F.TB_I32.Text)
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Umrechnung_na_fx_fz_fa_und_fUa_max()
+        Starten()
+        Oeffnen(Datensatz("Vorlage_PL12.jsc"))
+        Oberflaeche.Tun(Sub()
+                            ' Zeile 29 des Datensatzes: 6 Zellen
+                            Assert.Equal(200.0, F.P_WertUmrechnen(200, "NA"))
+                            Assert.Equal(100.0, F.P_WertUmrechnen(200, "fx0,5"))
+                            Assert.Equal(33.3, F.P_WertUmrechnen(111, "fx0.3"))
+                            Assert.Equal(120.0, F.P_WertUmrechnen(200, "fz0,1"), 6)
+                            Assert.Equal(53.8, F.P_WertUmrechnen(200, "fa0,25;3.8"), 6)
+                            Assert.Equal(16.8, F.P_WertUmrechnen(200, "fUa_max"), 6)
+                            Assert.Equal(0.0, F.P_WertUmrechnen(200, "FX0,5"))
+                            Assert.Equal("13.5 V", F.TB_I14.Text.Replace(",", "."))
                         End Sub)
     End Sub
 

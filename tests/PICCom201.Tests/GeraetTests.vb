@@ -77,6 +77,17 @@ Public Class GeraetTests
     End Sub
 
     <Fact>
+    Public Sub Rohdaten_Aenderung_wird_auf_Grenzwerte_geprueft()
+        Verbunden()
+        Dim Meldungen = Oberflaeche.MitDialogen(Sub() F.DGV_geraet.Rows(12).Cells("Wert").Value = "250")
+        Assert.Contains(Meldungen, Function(m) m.StartsWith("Ladestrom = 250  ueberschreitet WMAX = 200."))
+        Oberflaeche.Tun(Sub()
+                            Assert.Equal("200", F.ViewGeraet(12)("Wert"))
+                            Assert.Equal("20 A", F.TB_I12.Text)
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Vergleich_meldet_nur_abweichende_Parameter()
         Verbunden()
         Oeffnen(Geaendert(22, "9"))

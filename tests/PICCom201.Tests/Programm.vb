@@ -20,6 +20,10 @@ Public Module Programm
         Oberflaeche.Tun(Sub()
                             Global.PIC_Com_2._01.My.MyProject.Forms.Form1 = Nothing
                             F = Global.PIC_Com_2._01.My.MyProject.Forms.Form1
+                            ' Im Testprozess ist Application.StartupPath der Ordner des Testhosts;
+                            ' das Programm liegt mit seinen Werkzeugen im Ausgabeordner der Tests.
+                            F.Treiberpfad = AppContext.BaseDirectory.TrimEnd("/"c) & "\Treiber_Win2000_XP\"
+                            F.Utilitiespfad = AppContext.BaseDirectory.TrimEnd("/"c) & "\Utilities\"
                         End Sub)
         Return Oberflaeche.MitDialogen(Sub() F.Show())
     End Function

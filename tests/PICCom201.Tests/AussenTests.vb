@@ -64,7 +64,7 @@ Public Class AussenTests
 
     <Fact>
     Public Sub Form3_startet_die_FTDI_Werkzeuge_und_zeigt_die_Ordner()
-        Loeschen("Utilities/FTClean.log", "Utilities/FTDIUNIN.log", "Treiber_Win2000_XP/DPInst.log", "Treiber_Win2000_XP/FTDIUNIN.log")
+        Loeschen("Utilities/FTClean.log", "Utilities/FTDIUNIN.log", "Treiber_Win2000_XP/DPInst.log", "Treiber_Win2000_XP/FTDIUNIN.log", "devmgmt.log")
         Starten()
         Dim Werkzeuge As Form3 = Nothing
         Assert.Empty(Oberflaeche.MitDialogen(Sub()
@@ -74,7 +74,11 @@ Public Class AussenTests
                                                  Oberflaeche.Klick(Werkzeuge.B_StandardInstall)
                                                  Oberflaeche.Klick(Werkzeuge.B_Unin1)
                                                  Oberflaeche.Klick(Werkzeuge.B_Unin2)
+                                                 Oberflaeche.Klick(Werkzeuge.B_Devmgr)
                                              End Sub))
+        Assert.Equal("1", Environment.GetEnvironmentVariable("DEVMGR_SHOW_NONPRESENT_DEVICES"))
+        Oberflaeche.Tun(Sub() Oberflaeche.Klick(Werkzeuge.B_COM_Ports_Unvisible))
+        Assert.Equal("0", Environment.GetEnvironmentVariable("DEVMGR_SHOW_NONPRESENT_DEVICES"))
         Oberflaeche.Tun(Sub()
                             Oberflaeche.Klick(Werkzeuge.B_Dirs)
                             Assert.StartsWith("Application.StartupPath " & Application.StartupPath, Werkzeuge.TextBox1.Text)
@@ -85,6 +89,7 @@ Public Class AussenTests
         Assert.StartsWith("FTDI-Treiber aus ", Protokoll("Treiber_Win2000_XP/DPInst.log", 1)(0))
         Assert.Equal({"FTDI-Treiber deinstallieren nach FTDIUNIN.INI"}, Protokoll("Treiber_Win2000_XP/FTDIUNIN.log", 1))
         Assert.Equal({"FTDI-Treiber deinstallieren nach FTDIUNIN.INI"}, Protokoll("Utilities/FTDIUNIN.log", 1))
+        Assert.StartsWith("Anschlüsse (COM & LPT): ", Protokoll("devmgmt.log", 1)(0))
     End Sub
 
     <Fact>

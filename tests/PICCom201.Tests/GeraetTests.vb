@@ -35,6 +35,10 @@ Public Class GeraetTests
         Starten()
         Oberflaeche.Warten(Function() F.CB_Com.Enabled AndAlso F.BConnect.Enabled)
         Oberflaeche.Tun(Sub()
+                            F.CB_Com.Items.Clear()
+                            Oberflaeche.Klick(F.BComCheck)
+                            F.CB_Com.DroppedDown = False
+                            Assert.StartsWith("COM-Ports gefunden: ", F.TB_Log.Text)
                             Assert.Contains(Port, F.CB_Com.Items.Cast(Of String))
                             Assert.True(F.BConnect.Enabled)
                             F.CB_Com.SelectedIndex = -1
@@ -59,6 +63,18 @@ Public Class GeraetTests
                             Assert.True(F.RB_Bin_sammel2.Checked)
                             Assert.Equal("Standardvorlage L12", F.TB_comment.Text)
                             Assert.Equal("1427G13", F.LProject_G2.Text)
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Geraeteansicht_auffrischen_zeigt_wieder_die_Geraetedaten()
+        Verbunden(Geaendert(12, "120"))
+        Oeffnen(Datensatz("Vorlage_PL12.jsc"))
+        Oberflaeche.Tun(Sub()
+                            Assert.Equal("10 A", F.TB_I12.Text)
+                            Oberflaeche.Klick(F.B_G_Parameter_Refresh)
+                            Assert.Same(F.TP_Geraet, F.TC1.SelectedTab)
+                            Assert.Equal("12 A", F.TB_I12.Text)
                         End Sub)
     End Sub
 

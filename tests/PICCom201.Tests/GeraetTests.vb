@@ -79,6 +79,22 @@ Public Class GeraetTests
     End Sub
 
     <Fact>
+    Public Sub Versionsdialog_des_Geraets_aendert_den_Zwischenspeicher()
+        Verbunden()
+        Oberflaeche.Tun(Sub() Oberflaeche.Klick(F.GPara_aendern))
+        Oberflaeche.MitDialogen(Sub()
+                                    Dim d = Global.PIC_Com_2._01.My.MyProject.Forms.GPara_Aender
+                                    d.TB_Version.Text = "4"
+                                    d.TB_Tag.Text = "6"
+                                    d.OK_Button.PerformClick()
+                                End Sub)
+        Oberflaeche.Tun(Sub()
+                            Assert.Equal("4", F.ViewGeraet(8)("Wert"))
+                            Assert.Equal("06.11.24 B04", F.LPV_G1.Text)
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Zurueckschreiben_schreibt_ab_ID_8_und_sperrt_danach()
         Verbunden()
         Oberflaeche.Tun(Sub()

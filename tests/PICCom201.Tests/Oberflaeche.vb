@@ -128,7 +128,7 @@ Public NotInheritable Class Oberflaeche
     End Sub
 
     ''' <summary>Ein privates Feld des Programms lesen, z. B. den Zustand nach einem Schritt.</summary>
-    Public Shared Function Feld(ByVal Objekt As Object, ByVal Name As String, Optional ByVal Typ As Type = Nothing) As Object
-        Return If(Typ, Objekt.GetType()).GetField(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Objekt)
+    Public Shared Function Feld(ByVal Objekt As Object, ByVal Name As String) As Object
+        Return Objekt.GetType().GetField(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Objekt)
     End Function
 End Class

@@ -15,14 +15,13 @@ start)
   mkdir -p "$lauf"
   [ -f "$hier/bin/Debug/net48/Geraet.exe" ] || dotnet build "$hier" -v q >/dev/null
   [ -f "$hier/../pty/modemleitungen.so" ] || gcc -shared -fPIC -o "$hier/../pty/modemleitungen.so" "$hier/../pty/modemleitungen.c" -ldl
-  socat pty,raw,echo=0,link="$port" EXEC:"mono $hier/bin/Debug/net48/Geraet.exe $2 $3 ${4:-}" &
+  socat pty,raw,echo=0,link="$port" EXEC:"mono $hier/bin/Debug/net48/Geraet.exe $2 $3${4:+ $4}" &
   echo $! > "$lauf/socat.pid"
   for i in $(seq 50); do [ -e "$port" ] && break; sleep 0.1; done
   ;;
 stop)
   [ -f "$lauf/socat.pid" ] && kill "$(cat "$lauf/socat.pid")" 2>/dev/null || true
   rm -f "$lauf/socat.pid"
-  pkill -f "Geraet.exe" 2>/dev/null || true
   for i in $(seq 30); do [ -e "$port" ] || break; sleep 0.1; done
   ;;
 esac

@@ -280,6 +280,8 @@ Partial Public Class Form1
         Verbunden = S_Geraet_connected.Checked
         Freigaben_setzen()
         If Not Verbunden Then CB_Komtest.Checked = False
+        BConnect.Visible = Not Verbunden
+        BDisconnect.Visible = Verbunden
         L_Geraet_no.Visible = Not Verbunden
         L_Geraet_Realtime_no.Visible = Not Verbunden
         PP_Realtime.Enabled = Verbunden

@@ -96,6 +96,15 @@ Public NotInheritable Class Oberflaeche
         Eintrag.PerformClick()
     End Sub
 
+    ''' <summary>Tippt den Text in die Wert-Zelle der Zeile, wie der Benutzer: Zelle wählen, bearbeiten, Enter; dann läuft die Nachrichtenschleife.</summary>
+    Public Shared Sub Eintippen(ByVal Gitter As DataGridView, ByVal Zeile As Integer, ByVal Text As String)
+        Gitter.CurrentCell = Gitter.Rows(Zeile).Cells("Wert")
+        Gitter.BeginEdit(True)
+        Gitter.EditingControl.Text = Text
+        Gitter.GetType().GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Gitter, {Keys.Enter})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Antwort für einen Datei-Dialog: den Pfad eintragen und Öffnen/Speichern drücken.</summary>
     Public Shared Function Datei(ByVal Pfad As String, Optional ByVal Vorschlag As List(Of String) = Nothing) As Action(Of Form)
         Return Sub(f)

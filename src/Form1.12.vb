@@ -294,13 +294,10 @@ Partial Public Class Form1
 
     Private Sub DGV_geraet_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_geraet.CellValueChanged
         ' Every changed cell triggers a full limit check, a refill of the values and a fresh
-        ' version readout from the cache. They run once the grid has ended the edit: the refill
-        ' filters ViewGeraet, the grid's data source, which rebuilds the grid's rows.
-        BeginInvoke(New MethodInvoker(Sub()
-                                          P_Grenzwert_Check(ViewGeraet, G_Parameterzeilen)
-                                          P_WerteFuellen(G_Parameterzeilen)
-                                          G_Version_aus_Cache()
-                                      End Sub))
+        ' version readout from the cache.
+        P_Grenzwert_Check(ViewGeraet, G_Parameterzeilen)
+        P_WerteFuellen(G_Parameterzeilen)
+        G_Version_aus_Cache()
     End Sub
 
     Private Sub DGV_datei_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DGV_datei.CellBeginEdit

@@ -176,7 +176,9 @@ Partial Public Class Form1
             ' The sort order sets the row positions that Parameteranzeige_init reads.
             ViewGeraet.Sort = "ID"
             ViewGeraet.RowStateFilter = DataViewRowState.CurrentRows
-            DGV_geraet.DataSource = ViewGeraet
+            ' The grid gets a view of its own: the lookups filter ViewGeraet for single rows, and
+            ' each filter change would rebuild the grid's rows under a cell being edited.
+            DGV_geraet.DataSource = New DataView(ViewGeraet.Table, "", "ID", DataViewRowState.CurrentRows)
             'Parameterlabels einsortieren
             Parameterlabel_aktualisieren(Me.ViewGeraet)
 

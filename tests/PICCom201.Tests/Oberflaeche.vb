@@ -96,13 +96,20 @@ Public NotInheritable Class Oberflaeche
         Eintrag.PerformClick()
     End Sub
 
-    ''' <summary>Tippt den Text in die Wert-Zelle der Zeile, wie der Benutzer: Zelle wählen, bearbeiten, Enter; dann läuft die Nachrichtenschleife.</summary>
+    ''' <summary>
+    ''' Tippt den Text in die Wert-Zelle der Zeile, wie der Benutzer: Zelle wählen, bearbeiten,
+    ''' tippen und Enter. Während des Tippens (1,2 s) ticken die Timer des Programms.
+    ''' </summary>
     Public Shared Sub Eintippen(ByVal Gitter As DataGridView, ByVal Zeile As Integer, ByVal Text As String)
         Gitter.CurrentCell = Gitter.Rows(Zeile).Cells("Wert")
         Gitter.BeginEdit(True)
+        Dim Ende = Date.Now.AddSeconds(1.2)
+        Do While Date.Now < Ende
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
         Gitter.EditingControl.Text = Text
         Gitter.GetType().GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Gitter, {Keys.Enter})
-        Application.DoEvents()
     End Sub
 
     ''' <summary>Antwort für einen Datei-Dialog: den Pfad eintragen und Öffnen/Speichern drücken.</summary>

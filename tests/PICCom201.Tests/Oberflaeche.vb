@@ -103,11 +103,7 @@ Public NotInheritable Class Oberflaeche
     Public Shared Sub Eintippen(ByVal Gitter As DataGridView, ByVal Zeile As Integer, ByVal Text As String)
         Gitter.CurrentCell = Gitter.Rows(Zeile).Cells("Wert")
         Gitter.BeginEdit(True)
-        Dim Ende = Date.Now.AddSeconds(1.2)
-        Do While Date.Now < Ende
-            Application.DoEvents()
-            Thread.Sleep(20)
-        Loop
+        Pumpen(Function() False, 1.2)
         Gitter.EditingControl.Text = Text
         Gitter.GetType().GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Gitter, {Keys.Enter})
     End Sub
@@ -134,13 +130,15 @@ Public NotInheritable Class Oberflaeche
 
     ''' <summary>Pumpt die Nachrichten, bis die Bedingung gilt (höchstens 20 s).</summary>
     Public Shared Sub Warten(ByVal Bedingung As Func(Of Boolean))
-        Tun(Sub()
-                Dim Ende = Date.Now.AddSeconds(20)
-                Do Until Bedingung() OrElse Date.Now > Ende
-                    Application.DoEvents()
-                    Thread.Sleep(20)
-                Loop
-            End Sub)
+        Tun(Sub() Pumpen(Bedingung, 20))
+    End Sub
+
+    Private Shared Sub Pumpen(ByVal Bedingung As Func(Of Boolean), ByVal Sekunden As Double)
+        Dim Ende = Date.Now.AddSeconds(Sekunden)
+        Do Until Bedingung() OrElse Date.Now > Ende
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
     End Sub
 
     ''' <summary>Ein privates Feld des Programms lesen, z. B. den Zustand nach einem Schritt.</summary>

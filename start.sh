@@ -16,10 +16,12 @@ mono "$bin/MailSendAttachCmd.exe" /registrieren >/dev/null
 bash "$wurzel/stubs/Geraet/geraet.sh" start "$wurzel/src/Data/Vorlage_PL12.jsc" 65
 trap 'bash "$wurzel/stubs/Geraet/geraet.sh" stop' EXIT
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  n=99
+  while [ -e /tmp/.X$n-lock ]; do n=$((n + 1)); done
+  Xvfb :$n -screen 0 1280x1024x24 >/dev/null 2>&1 &
   trap 'kill $!; bash "$wurzel/stubs/Geraet/geraet.sh" stop' EXIT
-  export DISPLAY=:99
-  sleep 1
+  export DISPLAY=:$n
+  for i in $(seq 50); do [ -e /tmp/.X$n-lock ] && [ -e /tmp/.X11-unix/X$n ] && break; sleep 0.2; done
 fi
 argumente=()
 for a in "$@"; do [ -e "$a" ] && a=$(realpath "$a"); argumente+=("$a"); done

@@ -1,11 +1,7 @@
 Option Strict Off
 Option Explicit On
 Public Class DPara_Aender
-    ''' <summary>
-    ''' Also runs on Activated, so refocusing the dialog reloads the table values and discards
-    ''' unsaved edits.
-    ''' </summary>
-    Private Sub DPara_Aender_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load, Me.Activated
+    Private Sub DPara_Aender_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CByte throws if a stored value is not a number from 0 to 255.
         Me.TB_Version.Text = Form1.CStr2(CByte(Form1.ViewFile(8).Item("Wert")))
         Me.TB_Jahr.Text = Form1.CStr2(CByte(Form1.ViewFile(9).Item("Wert")))
@@ -15,6 +11,14 @@ Public Class DPara_Aender
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        ' Each field must hold a number from 0 to 255, the range of one parameter byte; else
+        ' nothing is stored and the dialog stays open.
+        For Each TB As TextBox In {TB_Version, TB_Jahr, TB_Monat, TB_Tag}
+            If Not Byte.TryParse(TB.Text, Nothing) Then
+                MsgBox("Bitte nur Zahlen von 0 bis 255 eingeben.")
+                Exit Sub
+            End If
+        Next
         Me.DialogResult = DialogResult.OK
         ' Daten abgleichen
         Form1.ViewFile(8).Item("Wert") = Me.TB_Version.Text

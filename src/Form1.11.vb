@@ -199,7 +199,7 @@ Partial Public Class Form1
     Private Sub Menue_Datei_Oeffnen_Click(sender As Object, e As EventArgs) Handles Menue_Datei_Oeffnen.Click
         Try
             If S_Datei_geladen.Checked Then
-                D_Datei_schliessen()
+                If D_Datei_schliessen() = False Then Exit Sub
             End If
             ' FileName is cleared before the dialog opens. If the user cancels, SaveDataPath is
             ' then empty, and Datei_Laden treats that as nothing selected.

@@ -43,13 +43,13 @@ Partial Public Class Form1
                         DSFile.WriteXml(Dateiname, XmlWriteMode.WriteSchema)
                         TB_Log.Text = "Datensatz " & Dateiname & " erfolgreich gespeichert" & vbNewLine & TB_Log.Text
                         My.Application.Log.WriteEntry(DateTime.Now.ToString & " Datensatz " & Dateiname & " erfolgreich gespeichert")
+                        '' Das Accept ist hier wichtig, damit man sie nachher nicht zum speichern angeboten wird
+                        DSFileVorlage.AcceptChanges()
+                        ' Both sets are marked unchanged only after the write, so the closing query
+                        ' no longer offers them for saving.
+                        DSFile.AcceptChanges()
                     End If
                 End With
-                '' Das Accept ist hier wichtig, damit man sie nachher nicht zum speichern angeboten wird
-                DSFileVorlage.AcceptChanges()
-                ' Both sets are marked unchanged here, so the closing query no longer offers them
-                ' for saving.
-                DSFile.AcceptChanges()
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
@@ -169,19 +169,18 @@ Partial Public Class Form1
                 fd = (CFD_SaveXMLFile.ShowDialog())
                 Dateiname = .FileName
                 If Dateiname <> "" And fd <> Windows.Forms.DialogResult.Cancel Then
-                    Static _logWriter As System.IO.StreamWriter = Nothing
-                    _logWriter = New System.IO.StreamWriter(CStr(Dateiname), False)
-                    ' The header calls the last field "Level", but its data comes from column "L".
-                    ' Any change must keep the header and the row order matching.
-                    Dim Zeile = "ID" & vbTab & "Para_Name_techn" & vbTab & "Wert" & vbTab & "Wmin" & vbTab & "Wmax" & vbTab & "Art" & vbTab & "Umrechnungsfaktor" & vbTab & "Kommentar_techn" & vbTab & "Level"
-                    _logWriter.WriteLine(Zeile)
-                    For i As Integer = 0 To v.Table.Rows.Count - 1
-                        Dim Datenzeile As String = v.Item(i).Item("ID") & vbTab & v.Item(i).Item("Para_Name_techn") & vbTab & v.Item(i).Item("Wert") & vbTab _
-                        & v.Item(i).Item("Wmin") & vbTab & v.Item(i).Item("Wmax") & vbTab & v.Item(i).Item("Art") & vbTab _
-                         & v.Item(i).Item("Umrechnungsfaktor") & vbTab & v.Item(i).Item("Kommentar_techn") & vbTab & v.Item(i).Item("L")
-                        _logWriter.WriteLine(Datenzeile)
-                    Next
-                    _logWriter.Close()
+                    Using _logWriter As New System.IO.StreamWriter(CStr(Dateiname), False)
+                        ' The header calls the last field "Level", but its data comes from column "L".
+                        ' Any change must keep the header and the row order matching.
+                        Dim Zeile = "ID" & vbTab & "Para_Name_techn" & vbTab & "Wert" & vbTab & "Wmin" & vbTab & "Wmax" & vbTab & "Art" & vbTab & "Umrechnungsfaktor" & vbTab & "Kommentar_techn" & vbTab & "Level"
+                        _logWriter.WriteLine(Zeile)
+                        For i As Integer = 0 To v.Table.Rows.Count - 1
+                            Dim Datenzeile As String = v.Item(i).Item("ID") & vbTab & v.Item(i).Item("Para_Name_techn") & vbTab & v.Item(i).Item("Wert") & vbTab _
+                            & v.Item(i).Item("Wmin") & vbTab & v.Item(i).Item("Wmax") & vbTab & v.Item(i).Item("Art") & vbTab _
+                             & v.Item(i).Item("Umrechnungsfaktor") & vbTab & v.Item(i).Item("Kommentar_techn") & vbTab & v.Item(i).Item("L")
+                            _logWriter.WriteLine(Datenzeile)
+                        Next
+                    End Using
                 End If
             End With
 

@@ -84,13 +84,12 @@ Partial Public Class Form1
         Anh = Me.DateidatensatzSpeichernUnter(False)
         ' This builds four space-separated arguments: Schneidersupport unquoted, then MailDaten, a
         ' fixed note text and the saved file path. Each of the last three is in double quotes so
-        ' that spaces survive. If the program cannot be started, the error is swallowed and no
-        ' message is shown.
+        ' that spaces survive. If the program cannot be started, the error is shown.
         Param = Schneidersupport + " " + """" + MailDaten + """" + " " + """" + "Anmerkungen zum Datensatz:" + """" + " " + """" + Anh + """"
         Try
             Process.Start("MailSendAttachCmd.exe", Param)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -104,6 +103,7 @@ Partial Public Class Form1
         Try
             Process.Start("MailSendAttachCmd.exe", Param)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 #End Region

@@ -662,7 +662,7 @@ Partial Public Class Form1
         '
         Me.AutoGLesenTSMI.Checked = My.MySettings.Default.AutoGLesen
         Me.AutoGLesenTSMI.CheckOnClick = True
-        Me.AutoGLesenTSMI.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.AutoGLesenTSMI.CheckState = If(My.MySettings.Default.AutoGLesen, System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
         Me.AutoGLesenTSMI.Name = "AutoGLesenTSMI"
         Me.AutoGLesenTSMI.Size = New System.Drawing.Size(340, 22)
         Me.AutoGLesenTSMI.Text = "Gerät automatisch auslesen beim Verbinden"

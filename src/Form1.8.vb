@@ -44,10 +44,10 @@ Partial Public Class Form1
             ' 7, so a text cannot contain ';' itself.
             SammelTooltipkommentar = Replace(ViewAusf(19).Item("Kommentar"), "#", vbNewLine)
             Sammeltooltip_Array = Split(SammelTooltipkommentar, ";") 'erzeugt ein Array
-            ' This only warns. With fewer than eight entries, one of the indexes below throws, and
-            ' the Catch then skips everything that follows, including the mode bits, the parameter
-            ' fields and the comment line. Entries beyond the eighth are ignored.
+            ' This only warns. With fewer than eight entries the missing texts stay empty. Entries
+            ' beyond the eighth are ignored.
             If Sammeltooltip_Array.Length <> 8 Then MsgBox("Fehler in Datensatz: Kommentare zu den Sammelstörmeldungen stimmen möglicherweise nicht.")
+            If Sammeltooltip_Array.Length < 8 Then Sammeltooltip_Array = Split(SammelTooltipkommentar & ";;;;;;;", ";")
             TT_Sammel.SetToolTip(P_Sammel0, Sammeltooltip_Array(0))
             TT_Sammel.SetToolTip(P_Sammel1, Sammeltooltip_Array(1))
             TT_Sammel.SetToolTip(P_Sammel2, Sammeltooltip_Array(2))
@@ -170,14 +170,15 @@ Partial Public Class Form1
             ViewAusfComment = ViewAusf(0).Item("Wert")
             ViewAusfKommentar = ViewAusf(0).Item("Kommentar")
             P_CommentRefresh(TB_comment, ViewAusfComment, ViewAusfKommentar)
-            ' Clear the filter because positional reads such as ViewAusf(19) and ViewAusf(28)
-            ' expect the whole table on the next call.
-            ViewAusf.RowFilter = ""  'ganze Tabelle wieder freigeben
 
         Catch ex As Exception
             ' Any failure only shows the message. Controls set before the failing step keep their
             ' new values, and later steps do not run.
             MsgBox(ex.Message, MsgBoxStyle.Critical, )
+        Finally
+            ' Clear the filter, also after a failure, because positional reads such as
+            ' ViewAusf(19) and ViewAusf(28) expect the whole table on the next call.
+            ViewAusf.RowFilter = ""  'ganze Tabelle wieder freigeben
         End Try
     End Sub
 

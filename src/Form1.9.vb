@@ -84,9 +84,10 @@ Partial Public Class Form1
         ' In ViewAusf, NumericUpDown aktuallisieren
         Try
 
-            ' Value is assigned while the old Minimum and Maximum still apply. NumericUpDown
-            ' throws when a value is outside its current range, and the Catch then shows the
-            ' message. The new limits are only set after that.
+            ' NumericUpDown throws when a value is outside its current range, so the range is
+            ' first opened to one byte, 0..255. The row's limits are set after the value.
+            NUD_wert.Minimum = 0
+            NUD_wert.Maximum = 255
             NUD_wert.Value = ViewAusf(n)("Wert")
 
             ' "na" means this row has no limit, and the control keeps its current bound.
@@ -386,7 +387,7 @@ Partial Public Class Form1
 
 
             TB_comment.Text = Wert
-            TT_TB_comment.AutoPopDelay = 0
+            TT_TB_comment.AutoPopDelay = 15000
             TT_TB_comment.IsBalloon = True
             Dim Part As String
             Part = Replace(comment, ";", vbCrLf)

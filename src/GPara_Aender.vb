@@ -1,9 +1,8 @@
 Public Class GPara_Aender
     ''' <summary>
-    ''' Also runs on Activated, so rows 8 to 11 reload whenever the dialog regains focus, replacing
-    ''' any typed text. CByte throws unless each stored value converts to 0..255.
+    ''' CByte throws unless each stored value converts to 0..255.
     ''' </summary>
-    Private Sub GPara_Aender_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated, MyBase.Load
+    Private Sub GPara_Aender_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TB_Version.Text = Form1.CStr2(CByte(Form1.ViewGeraet(8)("Wert")))
         TB_Jahr.Text = Form1.CStr2(CByte(Form1.ViewGeraet(9)("Wert")))
         TB_Monat.Text = Form1.CStr2(CByte(Form1.ViewGeraet(10)("Wert")))
@@ -11,6 +10,14 @@ Public Class GPara_Aender
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        ' Each field must hold a number from 0 to 255, the range of one parameter byte; else
+        ' nothing is stored and the dialog stays open.
+        For Each TB As TextBox In {TB_Version, TB_Jahr, TB_Monat, TB_Tag}
+            If Not Byte.TryParse(TB.Text, Nothing) Then
+                MsgBox("Bitte nur Zahlen von 0 bis 255 eingeben.")
+                Exit Sub
+            End If
+        Next
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
         Form1.ViewGeraet(8)("Wert") = TB_Version.Text

@@ -64,6 +64,15 @@ Public Class DateiTests
                             Assert.Equal("7", Zeile(32)("Wert"))
                             Assert.Equal("7 ", F.TB_I32.Text)
                         End Sub)
+
+        ' Rohdaten der Datei: ein Wert über dem Wmax des Felds
+        Level(F.Menue_Level_4, "Tiefspannung")
+        Oberflaeche.Tun(Sub() F.TC1.SelectedTab = F.TP_Datei_Ausf)
+        Assert.Empty(Oberflaeche.MitDialogen(Sub() Oberflaeche.Eintippen(F.DGV_datei, 12, "250")))
+        Oberflaeche.Tun(Sub()
+                            Assert.Equal(200D, F.NUD_I12.Maximum)
+                            Assert.Equal("20 A", F.TB_I12.Text)
+                        End Sub)
     End Sub
 
     <Fact>
@@ -87,15 +96,27 @@ Public Class DateiTests
     Public Sub Versionsdialog_aendert_Zeilen_8_bis_11_und_begrenzt_auf_Wmax()
         Starten()
         Oeffnen(Datensatz("Vorlage_PL12.jsc"))
-        Oberflaeche.Tun(Sub() Oberflaeche.Klick(F.DPara_aendern))
+        Dim d As DPara_Aender = Nothing
+        Oberflaeche.Tun(Sub()
+                            Oberflaeche.Klick(F.DPara_aendern)
+                            d = Global.PIC_Com_2._01.My.MyProject.Forms.DPara_Aender
+                        End Sub)
         Dim Meldungen = Oberflaeche.MitDialogen(Sub()
-                                                    Dim d = Global.PIC_Com_2._01.My.MyProject.Forms.DPara_Aender
-                                                    d.TB_Version.Text = "3"
-                                                    d.TB_Jahr.Text = "25"
-                                                    d.TB_Monat.Text = "13"
-                                                    d.TB_Tag.Text = "9"
+                                                    d.TB_Version.Text = "x"
                                                     d.OK_Button.PerformClick()
                                                 End Sub)
+        Assert.Equal({"Bitte nur Zahlen von 0 bis 255 eingeben."}, Meldungen)
+        Oberflaeche.Tun(Sub()
+                            Assert.Equal("1", Zeile(8)("Wert"))
+                            Assert.True(d.Visible)
+                        End Sub)
+        Meldungen = Oberflaeche.MitDialogen(Sub()
+                                                d.TB_Version.Text = "3"
+                                                d.TB_Jahr.Text = "25"
+                                                d.TB_Monat.Text = "13"
+                                                d.TB_Tag.Text = "9"
+                                                d.OK_Button.PerformClick()
+                                            End Sub)
         Assert.Contains(Meldungen, Function(m) m.Contains("ueberschreitet WMAX = 12"))
         Oberflaeche.Tun(Sub()
                             Assert.Equal("3", Zeile(8)("Wert"))
@@ -123,6 +144,10 @@ Public Class DateiTests
         Oberflaeche.Tun(Sub() F.NUD_I21.Value = 43)
         Oberflaeche.MitDialogen(Sub() Oberflaeche.Klick(F.Menue_Datei_DateidatensatzSpeichernUnter), Oberflaeche.Datei(Neu, Vorschlag))
         Assert.Equal("1427G13B01_241105.jsc", Path.GetFileName(Vorschlag(0)))
+        Oberflaeche.Tun(Sub() F.NUD_I22.Value = 44)
+        Oberflaeche.MitDialogen(Sub() Oberflaeche.Klick(F.Menue_Datei_DateidatensatzSpeichernUnter))
+        Oberflaeche.MitDialogen(Sub() Oberflaeche.Klick(F.Menue_Datei_Schliessen), Sub(f) CType(f, D_DataChanged).Abbrechen_Button.PerformClick())
+        Oberflaeche.Tun(Sub() Assert.True(F.S_Datei_geladen.Checked))
 
         Starten()
         Assert.Empty(Oeffnen(Neu))
@@ -149,6 +174,8 @@ Public Class DateiTests
 
         Oeffnen(Datensatz("Vorlage_PL12.jsc"))
         Oberflaeche.Tun(Sub() F.NUD_I24.Value = 26)
+        Oberflaeche.MitDialogen(Sub() Oberflaeche.Klick(F.Menue_Datei_Oeffnen), Abbrechen)
+        Oberflaeche.Tun(Sub() Assert.Equal("26", Zeile(24)("Wert")))
         Oberflaeche.MitDialogen(Sub() Oberflaeche.Klick(F.Menue_Dat_Beenden), Abbrechen)
         Oberflaeche.Tun(Sub() Assert.True(F.Visible))
     End Sub

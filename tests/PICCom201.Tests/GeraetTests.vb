@@ -47,7 +47,12 @@ Public Class GeraetTests
                             F.CB_Com.SelectedItem = Port
                             Assert.True(F.S_Geraet_connected.Checked)
                             F.AutoGVerbindenTSMI.Checked = False
+                            If Not F.AutoGLesenTSMI.Checked Then Oberflaeche.Klick(F.AutoGLesenTSMI)
+                            Oberflaeche.Klick(F.AutoGLesenTSMI)
+                            F.G_Disconnect()
                         End Sub)
+        Starten()
+        Oberflaeche.Tun(Sub() Assert.False(F.AutoGLesenTSMI.Checked))
     End Sub
 
     <Fact>
@@ -81,9 +86,21 @@ Public Class GeraetTests
     <Fact>
     Public Sub Versionsdialog_des_Geraets_aendert_den_Zwischenspeicher()
         Verbunden()
-        Oberflaeche.Tun(Sub() Oberflaeche.Klick(F.GPara_aendern))
+        Dim d As GPara_Aender = Nothing
+        Oberflaeche.Tun(Sub()
+                            Oberflaeche.Klick(F.GPara_aendern)
+                            d = Global.PIC_Com_2._01.My.MyProject.Forms.GPara_Aender
+                        End Sub)
+        Dim Meldungen = Oberflaeche.MitDialogen(Sub()
+                                                    d.TB_Version.Text = "300"
+                                                    d.OK_Button.PerformClick()
+                                                End Sub)
+        Assert.Equal({"Bitte nur Zahlen von 0 bis 255 eingeben."}, Meldungen)
+        Oberflaeche.Tun(Sub()
+                            Assert.Equal("1", F.ViewGeraet(8)("Wert"))
+                            Assert.True(d.Visible)
+                        End Sub)
         Oberflaeche.MitDialogen(Sub()
-                                    Dim d = Global.PIC_Com_2._01.My.MyProject.Forms.GPara_Aender
                                     d.TB_Version.Text = "4"
                                     d.TB_Tag.Text = "6"
                                     d.OK_Button.PerformClick()

@@ -67,6 +67,15 @@ Namespace My
                 Me("COM_Port_letzter") = value
             End Set
         End Property
+
+        ' Monos Einstellungsanbieter schreibt einen Wert, der noch auf seinem Vorgabewert steht,
+        ' leer in user.config; ein leerer COM_Port_letzter bricht den nächsten Start ab. Vor dem
+        ' Speichern wird darum jeder Wert neu gesetzt.
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs) Handles MyBase.SettingsSaving
+            For Each Wert As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                Wert.PropertyValue = Wert.PropertyValue
+            Next
+        End Sub
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>

@@ -31,6 +31,19 @@ Public Class GeraetTests
 
     <Fact>
     Public Sub Port_wird_gelistet_freigegeben_und_verbindet_bei_Auswahl()
+        ' Erster Start ohne Einstellungsdatei: Auto-Auslesen aus, Beenden speichert; der nächste
+        ' Start liest die Einstellungen aus der Datei.
+        For Each Datei In Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories)
+            If Datei.Contains("PICCom201.Tests") Then File.Delete(Datei)
+        Next
+        Global.PIC_Com_2._01.My.MySettings.Default.Reload()
+        Starten()
+        Oberflaeche.Tun(Sub() Oberflaeche.Klick(F.AutoGLesenTSMI))
+        Oberflaeche.MitDialogen(Sub() Oberflaeche.Klick(F.Menue_Dat_Beenden))
+        Global.PIC_Com_2._01.My.MySettings.Default.Reload()
+        Starten()
+        Oberflaeche.Tun(Sub() Assert.False(F.AutoGLesenTSMI.Checked))
+
         Geraet_Starten(Path.Combine(DatenQuelle, "Vorlage_PL12.jsc"))
         Starten()
         Oberflaeche.Warten(Function() F.CB_Com.Enabled AndAlso F.BConnect.Enabled)
@@ -47,12 +60,7 @@ Public Class GeraetTests
                             F.CB_Com.SelectedItem = Port
                             Assert.True(F.S_Geraet_connected.Checked)
                             F.AutoGVerbindenTSMI.Checked = False
-                            If Not F.AutoGLesenTSMI.Checked Then Oberflaeche.Klick(F.AutoGLesenTSMI)
-                            Oberflaeche.Klick(F.AutoGLesenTSMI)
-                            F.G_Disconnect()
                         End Sub)
-        Starten()
-        Oberflaeche.Tun(Sub() Assert.False(F.AutoGLesenTSMI.Checked))
     End Sub
 
     <Fact>

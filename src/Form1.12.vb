@@ -336,6 +336,20 @@ Partial Public Class Form1
         CStr2 = str
     End Function
 
+    ''' <summary>
+    ''' True when every field holds a number from 0 to 255, the range of one parameter byte;
+    ''' otherwise a message is shown and False returned. The two version dialogs check with it.
+    ''' </summary>
+    Public Function Bytefelder_pruefen(ByVal ParamArray Felder() As TextBox) As Boolean
+        For Each TB As TextBox In Felder
+            If Not Byte.TryParse(TB.Text, Nothing) Then
+                MsgBox("Bitte nur Zahlen von 0 bis 255 eingeben.")
+                Return False
+            End If
+        Next
+        Return True
+    End Function
+
     Private Sub CB_Com_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Com.SelectedIndexChanged
         BConnect.Enabled = True
         '' Autoconnect

@@ -10,14 +10,8 @@ Public Class GPara_Aender
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' Each field must hold a number from 0 to 255, the range of one parameter byte; else
-        ' nothing is stored and the dialog stays open.
-        For Each TB As TextBox In {TB_Version, TB_Jahr, TB_Monat, TB_Tag}
-            If Not Byte.TryParse(TB.Text, Nothing) Then
-                MsgBox("Bitte nur Zahlen von 0 bis 255 eingeben.")
-                Exit Sub
-            End If
-        Next
+        ' A field that is not a number from 0 to 255 stores nothing and keeps the dialog open.
+        If Not Form1.Bytefelder_pruefen(TB_Version, TB_Jahr, TB_Monat, TB_Tag) Then Exit Sub
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
         Form1.ViewGeraet(8)("Wert") = TB_Version.Text

@@ -30,7 +30,7 @@ Partial Public Class Form1
         If OpenFileDialog = True Then
             Try
                 With CFD_SaveXMLFile
-                    .Title = "Datensatz als Contoso-Dokument speichern"
+                    .Title = "Datensatz als XML-Dokument speichern"
                     .Filter = "JSC files (*.jsc)|*.jsc|All files (*.*)|*.*"
                     .FileName = Dateiname & ".jsc"
                     Dim fd As System.Windows.Forms.DialogResult

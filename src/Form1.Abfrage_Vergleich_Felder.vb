@@ -12,8 +12,8 @@ Partial Public Class Form1
             ' request.
             SP.DiscardInBuffer()
             'Schreibfreigabe senden
-            SP.BaseStream.WriteByte(&H81)
-            SP.BaseStream.WriteByte(&HAA)
+            SP.BaseStream.WriteByte(Befehl_Freigabe)
+            SP.BaseStream.WriteByte(Freigabe_Schluessel)
             ' Wait before reading so the device's reply has time to reach the input buffer.
             Sleep(GL_ZeitZwischenSendenUndEmpfangen)
 
@@ -21,7 +21,7 @@ Partial Public Class Form1
             ' which sets TimeoutFlag.
             Dim Rw_Fehler As Object = SP.ReadByte
             ' The device must echo AAh (170). Any other byte counts as a refusal.
-            If Rw_Fehler = &HAA Then
+            If Rw_Fehler = Freigabe_Schluessel Then
                 G_Schreibfreigabe = True
             Else
                 MsgBox("Gerät bringt kein AA bzw 170 als Bestätigung! Zurück kam '" & Rw_Fehler & "'." & vbCrLf & "Eventuell schon initialisiert?")
@@ -88,7 +88,7 @@ Partial Public Class Form1
             ' read. If no reply arrives, the read times out and the outer Catch disconnects.
             If S_Geraet_connected.Checked = True And Busy = False Then
                 SP.DiscardInBuffer()
-                SP.Write(Chr(1))
+                SP.Write(Chr(Befehl_Abfrage))
 
                 Thread.Sleep(GL_ZeitZwischenSendenUndEmpfangen)
                 Dim Dummy As Byte

@@ -212,7 +212,7 @@ Partial Public Class Form1
                 SaveDataPath = .FileName
 
                 ' With a cancelled dialog this shows an empty name.
-                Me.TBDatei_D.Text = Path.GetFileName(SaveDataPath.ToString)
+                Me.TBDatei_D.Text = Path.GetFileName(SaveDataPath)
 
             End With
 

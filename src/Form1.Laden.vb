@@ -110,10 +110,10 @@ Partial Public Class Form1
 
             ' A relative argument is resolved against the current working directory before it is
             ' stored.
-            SaveDataPath = System.IO.Path.GetFullPath(arguments(1).ToString())
+            SaveDataPath = System.IO.Path.GetFullPath(arguments(1))
 
             ''----- tbox mit Dateiname füllen 
-            TBDatei_D.Text = System.IO.Path.GetFileName(arguments(1).ToString())
+            TBDatei_D.Text = System.IO.Path.GetFileName(arguments(1))
 
             Datei_Laden()
 

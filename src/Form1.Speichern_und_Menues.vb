@@ -36,7 +36,7 @@ Partial Public Class Form1
                     Dim fd As System.Windows.Forms.DialogResult
                     ' The dialog's FileName is returned even when the dialog is cancelled. The
                     ' file is written only if the dialog was not cancelled and a name is set.
-                    fd = (CFD_SaveXMLFile.ShowDialog())
+                    fd = CFD_SaveXMLFile.ShowDialog()
                     Dateiname = .FileName
 
                     If Dateiname <> "" And fd <> Windows.Forms.DialogResult.Cancel Then
@@ -112,7 +112,7 @@ Partial Public Class Form1
                     .Filter = "JSC files (*.jsc)|*.jsc|All files (*.*)|*.*"
                     .FileName = Dateiname & ".jsc"
                     Dim fd As System.Windows.Forms.DialogResult
-                    fd = (CFD_SaveXMLFile.ShowDialog())
+                    fd = CFD_SaveXMLFile.ShowDialog()
                     Dateiname = .FileName
                     If Dateiname <> "" And fd <> Windows.Forms.DialogResult.Cancel Then
                         DSGeraet.WriteXml(Dateiname, XmlWriteMode.WriteSchema)
@@ -166,10 +166,10 @@ Partial Public Class Form1
                 .Filter = "CSV files (*.tsv)|*.tsv|All files (*.*)|*.*"
                 .FileName = Dateiname & ".tsv"
                 Dim fd As System.Windows.Forms.DialogResult
-                fd = (CFD_SaveXMLFile.ShowDialog())
+                fd = CFD_SaveXMLFile.ShowDialog()
                 Dateiname = .FileName
                 If Dateiname <> "" And fd <> Windows.Forms.DialogResult.Cancel Then
-                    Using _logWriter As New System.IO.StreamWriter(CStr(Dateiname), False)
+                    Using _logWriter As New System.IO.StreamWriter(Dateiname, False)
                         ' The header calls the last field "Level", but its data comes from column "L".
                         ' Any change must keep the header and the row order matching.
                         Dim Zeile = "ID" & vbTab & "Para_Name_techn" & vbTab & "Wert" & vbTab & "Wmin" & vbTab & "Wmax" & vbTab & "Art" & vbTab & "Umrechnungsfaktor" & vbTab & "Kommentar_techn" & vbTab & "Level"
@@ -257,7 +257,6 @@ Partial Public Class Form1
                 .Title = "Vorlage aus XML-Datei laden"
                 .Filter = "JSC files (*.jsc)|*.jsc|All files (*.*)|*.*"
                 .ShowDialog()
-                Environment.CurrentDirectory.ToString()
                 DateiNameTmp = .FileName
             End With
             Try
@@ -316,7 +315,7 @@ Partial Public Class Form1
     Private Sub B_Testsenden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Testsenden.Click
         ' One character with the code from NUD_TestSenden is sent. Chr accepts 0 to 255 only. With
         ' the SerialPort default ASCII encoding, codes above 127 go out as "?".
-        SP.Write(CChar(Chr(NUD_TestSenden.Value)))
+        SP.Write(Chr(NUD_TestSenden.Value))
         D2XX_Unit_NET.Sleep(200)
         ' Only bytes that arrive within the 200 ms wait are seen, and only the first one is shown.
         If SP.BytesToRead > 0 Then

@@ -39,7 +39,7 @@ Partial Public Class Form1
             DSFile.ReadXmlSchema(SaveDataPath)
             DSFile.ReadXml(SaveDataPath)
 
-            If DSFile.Tables(0).TableName.ToString <> "Brimedex-Parameter" Then
+            If DSFile.Tables(0).TableName <> "Brimedex-Parameter" Then
                 Return False                             ' Datei nicht ordungsgemäss.
             End If
 

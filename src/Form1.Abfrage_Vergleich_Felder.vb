@@ -91,8 +91,7 @@ Partial Public Class Form1
                 SP.Write(Chr(Befehl_Abfrage))
 
                 Thread.Sleep(GL_ZeitZwischenSendenUndEmpfangen)
-                Dim Dummy As Byte
-                Dummy = CByte(SP.ReadByte())
+                SP.ReadByte()
                 G_RT_Werte_lesen()
 
             End If
@@ -531,13 +530,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RB_Bin_sammel0_Clicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Bin_sammel0.Click
-        ' OnOffInit is always True, so a click simply toggles Sammel(0). A RadioButton cannot be
-        ' unchecked by clicking, so Checked is set by hand here.
-        Dim OnOffInit As Boolean = True
+        ' A click toggles Sammel(0). A RadioButton cannot be unchecked by clicking, so Checked is
+        ' set by hand here.
         If Sammel(0) = False Then
             Sammel(0) = True
             RB_Bin_sammel0.Checked = True
-        ElseIf Sammel(0) = OnOffInit Then
+        ElseIf Sammel(0) = True Then
             Sammel(0) = False
             RB_Bin_sammel0.Checked = False
         End If

@@ -414,9 +414,7 @@ Partial Public Class Form1
     Private Function D_Veraenderte_Daten_Abfrage_Abbruch()                                                ' ABfrage bei Veraenderungen
         If DSFile.HasChanges(DataRowState.Modified) Then
 
-            Dim Nachfrage As System.Windows.Forms.DialogResult
-            Nachfrage = D_DataChanged.ShowDialog()
-            Select Case Nachfrage
+            Select Case D_DataChanged.ShowDialog()
                 Case DialogResult.OK
                     DSFile.WriteXml(SaveDataPath, XmlWriteMode.WriteSchema)
                     Return False

@@ -186,9 +186,6 @@ Partial Public Class Form1
     '#################################################################################################################
     Private Sub NUD_Umschalt_auf_Gross(ByVal Gross As Boolean)
 
-        ' NUD_gross is always True, so the second Case matches Gross = True. The two cases cover
-        ' every Boolean value.
-        Dim NUD_gross As Boolean = True
         Select Case Gross
             Case False
                 ' The narrow width is 18 pixels, and the wide view uses 43. Every field listed in
@@ -212,7 +209,7 @@ Partial Public Class Form1
                 NUD_I30.Width = 18
                 NUD_I31.Width = 18
                 NUD_I32.Width = 18
-            Case NUD_gross  'umschalten in große Ansicht
+            Case True  'umschalten in große Ansicht
                 NUD_I12.Width = 43
                 NUD_I13.Width = 43
                 NUD_I14.Width = 43

@@ -6,7 +6,7 @@ Public Class D_DataChanged
         Me.Close()
     End Sub
 
-    Private Sub Nein_Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nein_Button.Click
+    Private Sub Nein_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nein_Button.Click
         ' The designer sets no DialogResult for Nein, so only this line supplies No.
         Me.DialogResult = DialogResult.No
         Me.Close()

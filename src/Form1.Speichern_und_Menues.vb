@@ -77,7 +77,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub Menue_Datei_GerätedatenAlsDateidatensatzSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_GeraetedatenAlsDateidatensatzSpeichern.Click
+    Private Sub Menue_Geraet_GeraetedatenAlsDateidatensatzSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_GeraetedatenAlsDateidatensatzSpeichern.Click
         GDatensatzSpeichernUnter(True)
     End Sub
 
@@ -149,7 +149,7 @@ Partial Public Class Form1
     ''' unlike the CStr2 naming of the XML save. On any error a message is shown and Nothing is
     ''' returned.
     ''' </summary>
-    Public Function GDatensatzExportTsv(ByRef OpenFileDialog As Boolean, ByVal v As DataView) As String
+    Public Function DatensatzExportTsv(ByRef OpenFileDialog As Boolean, ByVal v As DataView) As String
         Try
             Dim Dateiname = ""
             '' Dateinamen hinzufügen
@@ -169,16 +169,16 @@ Partial Public Class Form1
                 fd = CFD_SaveXMLFile.ShowDialog()
                 Dateiname = .FileName
                 If Dateiname <> "" And fd <> Windows.Forms.DialogResult.Cancel Then
-                    Using _logWriter As New System.IO.StreamWriter(Dateiname, False)
+                    Using Schreiber As New System.IO.StreamWriter(Dateiname, False)
                         ' The header calls the last field "Level", but its data comes from column "L".
                         ' Any change must keep the header and the row order matching.
                         Dim Zeile = "ID" & vbTab & "Para_Name_techn" & vbTab & "Wert" & vbTab & "Wmin" & vbTab & "Wmax" & vbTab & "Art" & vbTab & "Umrechnungsfaktor" & vbTab & "Kommentar_techn" & vbTab & "Level"
-                        _logWriter.WriteLine(Zeile)
+                        Schreiber.WriteLine(Zeile)
                         For i As Integer = 0 To v.Table.Rows.Count - 1
                             Dim Datenzeile As String = v.Item(i).Item("ID") & vbTab & v.Item(i).Item("Para_Name_techn") & vbTab & v.Item(i).Item("Wert") & vbTab _
                             & v.Item(i).Item("Wmin") & vbTab & v.Item(i).Item("Wmax") & vbTab & v.Item(i).Item("Art") & vbTab _
                              & v.Item(i).Item("Umrechnungsfaktor") & vbTab & v.Item(i).Item("Kommentar_techn") & vbTab & v.Item(i).Item("L")
-                            _logWriter.WriteLine(Datenzeile)
+                            Schreiber.WriteLine(Datenzeile)
                         Next
                     End Using
                 End If
@@ -503,7 +503,7 @@ Partial Public Class Form1
         End Select
     End Function
 
-    Private Sub GerätedparameterZurückschreibenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_ParameterZurückschreiben.Click, B_Gschreiben.Click
+    Private Sub Menue_Geraet_ParameterZurückschreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_ParameterZurückschreiben.Click, B_Gschreiben.Click
         G_Schreiben()
         ' The single-line If puts both statements in the Then part. On a read/write error the
         ' device is disconnected and the flag is reset. Only a clean write accepts the changes, so
@@ -511,13 +511,13 @@ Partial Public Class Form1
         If S_RW_Fehler.Checked Then G_Disconnect() : S_RW_Fehler.Checked = False Else DSGeraet.AcceptChanges()
     End Sub
 
-    Private Sub GerätedatenMitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_GDatenMitDateidatenVergleichen.Click
+    Private Sub Menue_Geraet_GDatenMitDateidatenVergleichen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_GDatenMitDateidatenVergleichen.Click
         Phys_Vergleich()
         TB_Log.Text = "Parameter aus Datei " & SaveDataPath & " und dem Gerät erfogreich verglichen" & vbNewLine & TB_Log.Text
         My.Application.Log.WriteEntry(DateTime.Now.ToString & " Parameter aus Datei " & SaveDataPath & " und dem Gerät erfogreich verglichen")
     End Sub
 
-    Private Sub DateiparameterInsGerätSchreibenUndVerifizierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_DateiparameterInsGeraetSchreibenUndVerifizieren.Click
+    Private Sub Menue_Geraet_DateiparameterInsGeraetSchreibenUndVerifizieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menue_Geraet_DateiparameterInsGeraetSchreibenUndVerifizieren.Click
         ' The write runs first, so the comparison checks the device against the file data just
         ' sent.
         D_insGeraet()

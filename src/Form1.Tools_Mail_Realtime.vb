@@ -67,11 +67,11 @@ Partial Public Class Form1
 #End Region 'Buttons Quicklinks und KopfMenue/ StartSeite
 
 #Region "Schalter Einstellungen"
-    Private Sub AutoGLesenTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoGLesenTSMI.CheckedChanged
+    Private Sub AutoGLesenTSMI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoGLesenTSMI.CheckedChanged
         My.Settings.AutoGLesen = AutoGLesenTSMI.CheckState
     End Sub
 
-    Private Sub AutoGVerbindenTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoGVerbindenTSMI.CheckedChanged
+    Private Sub AutoGVerbindenTSMI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoGVerbindenTSMI.CheckedChanged
         My.Settings.AutoGVerbinden = AutoGVerbindenTSMI.CheckState
     End Sub
 
@@ -225,7 +225,7 @@ Partial Public Class Form1
 
    
     Private Sub B_G_ExportAlsCsv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_G_ExportAlsCsv.Click
-        GDatensatzExportTsv(True, ViewGeraet)
+        DatensatzExportTsv(True, ViewGeraet)
     End Sub
 
 
@@ -233,7 +233,7 @@ Partial Public Class Form1
 
 #Region "Export als TsvFile"
     Private Sub B_D_ExportAlsCsv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_D_ExportAlsCsv.Click
-        GDatensatzExportTsv(True, ViewFile)
+        DatensatzExportTsv(True, ViewFile)
     End Sub
 
 #End Region

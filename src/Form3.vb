@@ -1,9 +1,6 @@
 Public Class Form3
 
-    ''' <summary>
-    ''' Bound to B_FTClean through Handles, not by its name.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_FTClean.Click
+    Private Sub B_FTClean_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_FTClean.Click
         FTClean()
 	End Sub
 
@@ -35,7 +32,7 @@ Public Class Form3
         FTUninst2()
     End Sub
 
-    Private Sub B_Devmgr_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Devmgr.Click
+    Private Sub B_Devmgr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Devmgr.Click
         ' Keep this call before Devmgr so its change is already made when Devmgr runs.
         COM_Ports_Visible()
         Devmgr()

@@ -6,7 +6,7 @@ Public Class G_DataChanged
         Me.Close()
     End Sub
 
-    Private Sub Nein_Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nein_Button.Click
+    Private Sub Nein_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nein_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.No
         Me.Close()
     End Sub

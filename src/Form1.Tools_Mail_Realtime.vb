@@ -213,7 +213,7 @@ Partial Public Class Form1
         TSPB_Buffer.Value = TSPB_Buffer.Minimum
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_Realtime_Werte_Lesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Realtime_Werte_Lesen.Click
         G_RT_Werte_lesen()
     End Sub
 

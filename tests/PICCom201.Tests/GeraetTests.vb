@@ -225,6 +225,10 @@ Public Class GeraetTests
                             F.NUD_Speicheradresse.Value = 30
                             F.NUD_Schreibwert.Value = 9
                             Oberflaeche.Klick(F.B_Testschreiben)
+                            F.myTimer.Stop()
+                            F.TB_Realtime1.Text = ""
+                            Oberflaeche.Klick(F.B_Realtime_Werte_Lesen)
+                            Assert.Equal("20.1 ", F.TB_Realtime1.Text)
                         End Sub)
         Assert.Equal(9, Speicher(30))
     End Sub
